@@ -93,12 +93,13 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' SelectedItem is a path from ListBox1. Label2 takes ListBox2's own current text, not the
-    ''' entry at ListBox1's index.
+    ''' SelectedItem is a path from ListBox1. ListBox2 selects the name at the same index, so Label2
+    ''' shows the chosen track's name.
     ''' </summary>
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
         Label1.Text = ListBox1.Text
+        ListBox2.SelectedIndex = ListBox1.SelectedIndex
         Label2.Text = ListBox2.Text
         Me.PictureBox9.Visible = True
         Me.PictureBox8.Visible = False

@@ -1,0 +1,3 @@
+Public Class Ayuda_de_Song_Team
+
+End Class
