@@ -2,13 +2,6 @@ Imports SongTeam_4.My
 Imports WMPLib.WMPPlayState
 
 Public Class Form1Tests
-    Private Shared Sub Pistas(ByVal ParamArray rutas() As String)
-        For Each ruta In rutas
-            MySettings.Default.Direcciones.Add(ruta)
-            MySettings.Default.Nombres.Add(IO.Path.GetFileName(ruta))
-        Next
-    End Sub
-
     <Fact>
     Public Sub AlIniciarListaLoGuardadoYCreaVideoOculto()
         EnHilo(Sub()

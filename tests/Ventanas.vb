@@ -6,7 +6,7 @@ Imports SongTeam_4.My
 
 ''' <summary>
 ''' The forms of My.Forms belong to the thread that made them, so each test runs on a thread of its
-''' own, starts from empty settings lists and disposes the forms it opened.
+''' own, starts from the default settings and disposes the forms it opened.
 ''' </summary>
 Module Ventanas
     Sub EnHilo(ByVal cuerpo As Action)
@@ -14,10 +14,7 @@ Module Ventanas
         Dim hilo As New Threading.Thread(
             Sub()
                 Try
-                    MySettings.Default.Direcciones.Clear()
-                    MySettings.Default.Nombres.Clear()
-                    MySettings.Default.Favoritos.Clear()
-                    MySettings.Default.Lista = ""
+                    MySettings.Default.Reset()
                     cuerpo()
                 Catch ex As Exception
                     fallo = ExceptionDispatchInfo.Capture(ex)
@@ -31,6 +28,14 @@ Module Ventanas
         hilo.Start()
         hilo.Join()
         If fallo IsNot Nothing Then fallo.Throw()
+    End Sub
+
+    ''' <summary>Saved tracks, each path with its name, as Agregar stores them.</summary>
+    Sub Pistas(ByVal ParamArray rutas() As String)
+        For Each ruta In rutas
+            MySettings.Default.Direcciones.Add(ruta)
+            MySettings.Default.Nombres.Add(IO.Path.GetFileName(ruta))
+        Next
     End Sub
 
     Function Principal() As SongTeam_4.Form1

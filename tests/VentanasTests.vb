@@ -47,8 +47,7 @@ Public Class VentanasTests
     <Fact>
     Public Sub UnFavoritoSeListaUnaVezYSeGuardaAlSalir()
         EnHilo(Sub()
-                   MySettings.Default.Direcciones.Add("/musica/a.mp3")
-                   MySettings.Default.Nombres.Add("a.mp3")
+                   Pistas("/musica/a.mp3")
                    Dim f = Principal()
                    f.ListBox1.SelectedIndex = 0
                    AlAbrirse(Sub(aviso) aviso.Close())
@@ -64,8 +63,7 @@ Public Class VentanasTests
     <Fact>
     Public Sub AlertaSiBorraTodoYNoNoCambiaNada()
         EnHilo(Sub()
-                   MySettings.Default.Direcciones.Add("/musica/a.mp3")
-                   MySettings.Default.Nombres.Add("a.mp3")
+                   Pistas("/musica/a.mp3")
                    MySettings.Default.Favoritos.Add("/musica/a.mp3")
                    Dim f = Principal()
                    f.LimpiarTodaLaMemoriaToolStripMenuItem.PerformClick()
@@ -86,8 +84,7 @@ Public Class VentanasTests
     <Fact>
     Public Sub ElMinireproductorSigueLaPistaYAlCerrarseVuelveLaPrincipal()
         EnHilo(Sub()
-                   MySettings.Default.Direcciones.Add("/musica/a.mp3")
-                   MySettings.Default.Nombres.Add("a.mp3")
+                   Pistas("/musica/a.mp3")
                    Dim f = Principal()
                    f.ListBox1.SelectedIndex = 0
                    f.ActivarMinireproductorToolStripMenuItem1.PerformClick()
@@ -111,8 +108,7 @@ Public Class VentanasTests
     <Fact>
     Public Sub ElVideoReproduceYAlCerrarseDevuelveLosControles()
         EnHilo(Sub()
-                   MySettings.Default.Direcciones.Add("/musica/a.mp4")
-                   MySettings.Default.Nombres.Add("a.mp4")
+                   Pistas("/musica/a.mp4")
                    Dim f = Principal()
                    f.ListBox1.SelectedIndex = 0
                    f.VerReproducciónEnVideoToolStripMenuItem.PerformClick()
