@@ -7,10 +7,11 @@ Public Class Agregar
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             For Each archivo In OpenFileDialog1.FileNames
+                Dim nombre = System.IO.Path.GetFileName(archivo)
                 Form1.ListBox1.Items.Add(archivo)
                 My.Settings.Direcciones.Add(archivo)
-                Form1.ListBox2.Items.Add(System.IO.Path.GetFileName(archivo))
-                My.Settings.Nombres.Add(System.IO.Path.GetFileName(archivo))
+                Form1.ListBox2.Items.Add(nombre)
+                My.Settings.Nombres.Add(nombre)
             Next
             My.Settings.Save()
             Me.Close()

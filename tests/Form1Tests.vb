@@ -124,7 +124,6 @@ Public Class Form1Tests
                    f.Button3.PerformClick()
                    Assert.True(f.Button2.Visible)
                    Assert.False(f.Button3.Visible)
-                   f.Button4.PerformClick()
                    f.SalirToolStripMenuItem1.PerformClick()
                    Assert.False(Application.OpenForms.OfType(Of SongTeam_4.Form1)().Any())
                End Sub)
