@@ -410,9 +410,10 @@ Public Class Form1
 
     ''' <summary>
     ''' The track goes both to the open Favoritos form's list and to the settings list
-    ''' My.Settings.Favoritos.
+    ''' My.Settings.Favoritos. With no track selected nothing is added.
     ''' </summary>
     Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
         MsgBox("¡Pista agregada a Favoritos!")
         Favoritos.ListBox1.Items.Add(ListBox1.SelectedItem)
         My.Settings.Favoritos.Add(ListBox1.SelectedItem)

@@ -49,8 +49,9 @@ Public Class VentanasTests
         EnHilo(Sub()
                    Pistas("/musica/a.mp3")
                    Dim f = Principal()
-                   f.ListBox1.SelectedIndex = 0
                    AlAbrirse(Sub(aviso) aviso.Close())
+                   Clic(f.PictureBox14) ' no track selected: no message, nothing added
+                   f.ListBox1.SelectedIndex = 0
                    Clic(f.PictureBox14)
                    f.VerFavoritosToolStripMenuItem1.PerformClick()
                    Assert.Equal({"/musica/a.mp3"}, MyProject.Forms.Favoritos.ListBox1.Items.Cast(Of String)())
