@@ -148,10 +148,10 @@ Public Class Form1
         ' ListBox1 gets paths and ListBox2 gets names from two separate settings lists, in stored
         ' order. An index pairs a path with its name only while both lists keep that order.
         For I = 0 To My.Settings.Direcciones.Count - 1
-            ListBox1.Items.Add((My.Settings.Direcciones.Item(I)))
+            ListBox1.Items.Add(My.Settings.Direcciones.Item(I))
         Next
         For J = 0 To My.Settings.Nombres.Count - 1
-            ListBox2.Items.Add((My.Settings.Nombres.Item(J)))
+            ListBox2.Items.Add(My.Settings.Nombres.Item(J))
         Next
         ' Label5 shows the playlist name saved by Button11.
         Me.Label5.Text = My.Settings.Lista
